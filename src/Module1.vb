@@ -1,4 +1,4 @@
-Module Module1
+Public Module Module1
 
     Function StrLeft(ByVal InString As String, ByVal LeftLen As Integer) As String
         ' Text that is only spaces returns "" rather than the spaces, so trailing blanks are never
